@@ -1,0 +1,3 @@
+Public Class cFormel
+
+End Class
