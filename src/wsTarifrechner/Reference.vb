@@ -612,4 +612,342 @@ Namespace wsTarifrechner
         End Function
     End Class
     
+    <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://soltemex.de/")>  _
+    Public Enum eAccess
+        NotDefined = 0
+        NotValid = 1
+        NoAccess = 2
+        AccessPending = 3
+        Kunde = 4
+        Mitarbeiter = 10
+        Admin = 11
+    End Enum
+    
+    <System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://soltemex.de/")>  _
+    Public Enum eAuthResponse
+        OK
+        ClientAlreadyRegistered
+        AuthRequestError
+    End Enum
+    
+    Public Delegate Sub HelloWorldCompletedEventHandler(ByVal sender As Object, ByVal e As HelloWorldCompletedEventArgs)
+    
+    Public Class HelloWorldCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub dummyCompletedEventHandler(ByVal sender As Object, ByVal e As dummyCompletedEventArgs)
+    
+    Public Class dummyCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As dsPreisliste
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),dsPreisliste)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub getServiceVersionCompletedEventHandler(ByVal sender As Object, ByVal e As getServiceVersionCompletedEventArgs)
+    
+    Public Class getServiceVersionCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub checkClientVersionCompletedEventHandler(ByVal sender As Object, ByVal e As checkClientVersionCompletedEventArgs)
+    
+    Public Class checkClientVersionCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub checkLauncherVersionCompletedEventHandler(ByVal sender As Object, ByVal e As checkLauncherVersionCompletedEventArgs)
+    
+    Public Class checkLauncherVersionCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub authorizeClientCompletedEventHandler(ByVal sender As Object, ByVal e As authorizeClientCompletedEventArgs)
+    
+    Public Class authorizeClientCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As eAccess
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),eAccess)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub getDieselzuschlagCompletedEventHandler(ByVal sender As Object, ByVal e As getDieselzuschlagCompletedEventArgs)
+    
+    Public Class getDieselzuschlagCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Double
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Double)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub checkPriceVersionCompletedEventHandler(ByVal sender As Object, ByVal e As checkPriceVersionCompletedEventArgs)
+    
+    Public Class checkPriceVersionCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub requestAuthCompletedEventHandler(ByVal sender As Object, ByVal e As requestAuthCompletedEventArgs)
+    
+    Public Class requestAuthCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As eAuthResponse
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),eAuthResponse)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub setClientInfoCompletedEventHandler(ByVal sender As Object, ByVal e As setClientInfoCompletedEventArgs)
+    
+    Public Class setClientInfoCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As eAccess
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),eAccess)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub setAccessCompletedEventHandler(ByVal sender As Object, ByVal e As setAccessCompletedEventArgs)
+    
+    Public Class setAccessCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub getClientsCompletedEventHandler(ByVal sender As Object, ByVal e As getClientsCompletedEventArgs)
+    
+    Public Class getClientsCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As dsConfig.dtMACDataTable
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),dsConfig.dtMACDataTable)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub setAdminPassCompletedEventHandler(ByVal sender As Object, ByVal e As setAdminPassCompletedEventArgs)
+    
+    Public Class setAdminPassCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub isSetAdminPassCompletedEventHandler(ByVal sender As Object, ByVal e As isSetAdminPassCompletedEventArgs)
+    
+    Public Class isSetAdminPassCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub checkAdminPassCompletedEventHandler(ByVal sender As Object, ByVal e As checkAdminPassCompletedEventArgs)
+    
+    Public Class checkAdminPassCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    Public Delegate Sub setClientDieselzuschlagCompletedEventHandler(ByVal sender As Object, ByVal e As setClientDieselzuschlagCompletedEventArgs)
+    
+    Public Class setClientDieselzuschlagCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                Me.RaiseExceptionIfNecessary
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
 End Namespace

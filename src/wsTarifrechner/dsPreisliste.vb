@@ -15,6 +15,231 @@ Namespace wsTarifrechner
     Partial Public Class dsPreisliste
         Inherits DataSet
         
+        Private _schemaSerializationMode As SchemaSerializationMode = SchemaSerializationMode.IncludeSchema
+        
+        Private tablePartner As PartnerDataTable
+        Private tableZonenliste As ZonenlisteDataTable
+        Private tableFormelklasse As FormelklasseDataTable
+        Private tablePreisliste As PreislisteDataTable
+        Private tablePaket As PaketDataTable
+        Private tableProperties As PropertiesDataTable
+        Private tablePLZListe As PLZListeDataTable
+        Private tableLaufzeit As LaufzeitDataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.BeginInit
+            Me.InitClass
+            Dim schemaChangedHandler As CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+            AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+            Me.EndInit
+        End Sub
+        
+        Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context, false)
+            If (Me.IsBinarySerialized(info, context) = true) Then
+                Me.InitVars(false)
+            Else
+                Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+                Me.ReadXmlSchema(New System.Xml.XmlTextReader(New System.IO.StringReader(strSchema)))
+                Me.InitVars
+                Me.GetSerializationData(info, context)
+            End If
+            Dim schemaChangedHandler As CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+            AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        End Sub
+        
+        Public ReadOnly Property Partner() As PartnerDataTable
+            Get
+                Return Me.tablePartner
+            End Get
+        End Property
+        
+        Public ReadOnly Property Zonenliste() As ZonenlisteDataTable
+            Get
+                Return Me.tableZonenliste
+            End Get
+        End Property
+        
+        Public ReadOnly Property Formelklasse() As FormelklasseDataTable
+            Get
+                Return Me.tableFormelklasse
+            End Get
+        End Property
+        
+        Public ReadOnly Property Preisliste() As PreislisteDataTable
+            Get
+                Return Me.tablePreisliste
+            End Get
+        End Property
+        
+        Public ReadOnly Property Paket() As PaketDataTable
+            Get
+                Return Me.tablePaket
+            End Get
+        End Property
+        
+        Public ReadOnly Property Properties() As PropertiesDataTable
+            Get
+                Return Me.tableProperties
+            End Get
+        End Property
+        
+        Public ReadOnly Property PLZListe() As PLZListeDataTable
+            Get
+                Return Me.tablePLZListe
+            End Get
+        End Property
+        
+        Public ReadOnly Property Laufzeit() As LaufzeitDataTable
+            Get
+                Return Me.tableLaufzeit
+            End Get
+        End Property
+        
+        Public Overrides Property SchemaSerializationMode() As SchemaSerializationMode
+            Get
+                Return Me._schemaSerializationMode
+            End Get
+            Set
+                Me._schemaSerializationMode = value
+            End Set
+        End Property
+        
+        Protected Overrides Sub InitializeDerivedDataSet()
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public Overrides Function Clone() As DataSet
+            Dim cln As dsPreisliste = CType(MyBase.Clone,dsPreisliste)
+            cln.InitVars
+            cln.SchemaSerializationMode = Me.SchemaSerializationMode
+            Return cln
+        End Function
+        
+        Protected Overrides Function ShouldSerializeTables() As Boolean
+            Return false
+        End Function
+        
+        Protected Overrides Function ShouldSerializeRelations() As Boolean
+            Return false
+        End Function
+        
+        Protected Overrides Sub ReadXmlSerializable(ByVal reader As System.Xml.XmlReader)
+            ' Die Tabellen stehen fest, eingelesen werden nur die Zeilen.
+            Me.ReadXml(reader)
+            Me.InitVars
+        End Sub
+        
+        Protected Overrides Function GetSchemaSerializable() As XmlSchema
+            Dim stream As System.IO.MemoryStream = New System.IO.MemoryStream()
+            Me.WriteXmlSchema(New System.Xml.XmlTextWriter(stream, Nothing))
+            stream.Position = 0
+            Return XmlSchema.Read(New System.Xml.XmlTextReader(stream), Nothing)
+        End Function
+        
+        Friend Overloads Sub InitVars()
+            Me.InitVars(true)
+        End Sub
+        
+        Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+            Me.tablePartner = CType(MyBase.Tables("Partner"),PartnerDataTable)
+            If initTable AndAlso (Not (Me.tablePartner) Is Nothing) Then
+                Me.tablePartner.InitVars
+            End If
+            Me.tableZonenliste = CType(MyBase.Tables("Zonenliste"),ZonenlisteDataTable)
+            If initTable AndAlso (Not (Me.tableZonenliste) Is Nothing) Then
+                Me.tableZonenliste.InitVars
+            End If
+            Me.tableFormelklasse = CType(MyBase.Tables("Formelklasse"),FormelklasseDataTable)
+            If initTable AndAlso (Not (Me.tableFormelklasse) Is Nothing) Then
+                Me.tableFormelklasse.InitVars
+            End If
+            Me.tablePreisliste = CType(MyBase.Tables("Preisliste"),PreislisteDataTable)
+            If initTable AndAlso (Not (Me.tablePreisliste) Is Nothing) Then
+                Me.tablePreisliste.InitVars
+            End If
+            Me.tablePaket = CType(MyBase.Tables("Paket"),PaketDataTable)
+            If initTable AndAlso (Not (Me.tablePaket) Is Nothing) Then
+                Me.tablePaket.InitVars
+            End If
+            Me.tableProperties = CType(MyBase.Tables("Properties"),PropertiesDataTable)
+            If initTable AndAlso (Not (Me.tableProperties) Is Nothing) Then
+                Me.tableProperties.InitVars
+            End If
+            Me.tablePLZListe = CType(MyBase.Tables("PLZListe"),PLZListeDataTable)
+            If initTable AndAlso (Not (Me.tablePLZListe) Is Nothing) Then
+                Me.tablePLZListe.InitVars
+            End If
+            Me.tableLaufzeit = CType(MyBase.Tables("Laufzeit"),LaufzeitDataTable)
+            If initTable AndAlso (Not (Me.tableLaufzeit) Is Nothing) Then
+                Me.tableLaufzeit.InitVars
+            End If
+        End Sub
+        
+        Private Sub InitClass()
+            Me.DataSetName = "dsPreisliste"
+            Me.Prefix = ""
+            Me.Namespace = "http://tempuri.org/dsPreisliste.xsd"
+            Me.EnforceConstraints = true
+            Me.SchemaSerializationMode = SchemaSerializationMode.IncludeSchema
+            Me.tablePartner = New PartnerDataTable()
+            MyBase.Tables.Add(Me.tablePartner)
+            Me.tableZonenliste = New ZonenlisteDataTable()
+            MyBase.Tables.Add(Me.tableZonenliste)
+            Me.tableFormelklasse = New FormelklasseDataTable()
+            MyBase.Tables.Add(Me.tableFormelklasse)
+            Me.tablePreisliste = New PreislisteDataTable()
+            MyBase.Tables.Add(Me.tablePreisliste)
+            Me.tablePaket = New PaketDataTable()
+            MyBase.Tables.Add(Me.tablePaket)
+            Me.tableProperties = New PropertiesDataTable()
+            MyBase.Tables.Add(Me.tableProperties)
+            Me.tablePLZListe = New PLZListeDataTable()
+            MyBase.Tables.Add(Me.tablePLZListe)
+            Me.tableLaufzeit = New LaufzeitDataTable()
+            MyBase.Tables.Add(Me.tableLaufzeit)
+        End Sub
+        
+        Private Sub SchemaChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            If (e.Action = CollectionChangeAction.Remove) Then
+                Me.InitVars
+            End If
+        End Sub
+        
+        Public Shared Function GetTypedDataSetSchema(ByVal xs As XmlSchemaSet) As XmlSchemaComplexType
+            Dim ds As dsPreisliste = New dsPreisliste()
+            Dim type As XmlSchemaComplexType = New XmlSchemaComplexType()
+            Dim sequence As XmlSchemaSequence = New XmlSchemaSequence()
+            Dim any As XmlSchemaAny = New XmlSchemaAny()
+            any.Namespace = ds.Namespace
+            sequence.Items.Add(any)
+            type.Particle = sequence
+            Dim dsSchema As XmlSchema = ds.GetSchemaSerializable
+            If Not xs.Contains(dsSchema.TargetNamespace) Then xs.Add(dsSchema)
+            Return type
+        End Function
+        
+        Public Delegate Sub PartnerRowChangeEventHandler(ByVal sender As Object, ByVal e As PartnerRowChangeEvent)
+        
+        Public Delegate Sub ZonenlisteRowChangeEventHandler(ByVal sender As Object, ByVal e As ZonenlisteRowChangeEvent)
+        
+        Public Delegate Sub FormelklasseRowChangeEventHandler(ByVal sender As Object, ByVal e As FormelklasseRowChangeEvent)
+        
+        Public Delegate Sub PreislisteRowChangeEventHandler(ByVal sender As Object, ByVal e As PreislisteRowChangeEvent)
+        
+        Public Delegate Sub PaketRowChangeEventHandler(ByVal sender As Object, ByVal e As PaketRowChangeEvent)
+        
+        Public Delegate Sub PropertiesRowChangeEventHandler(ByVal sender As Object, ByVal e As PropertiesRowChangeEvent)
+        
+        Public Delegate Sub PLZListeRowChangeEventHandler(ByVal sender As Object, ByVal e As PLZListeRowChangeEvent)
+        
+        Public Delegate Sub LaufzeitRowChangeEventHandler(ByVal sender As Object, ByVal e As LaufzeitRowChangeEvent)
+        
         Partial Public Class PartnerDataTable
             Inherits DataTable
             Implements System.Collections.IEnumerable
@@ -26,6 +251,75 @@ Namespace wsTarifrechner
             Private columnLogo As DataColumn
             
             Private columnMinGewichtBeiEuropalette As DataColumn
+            
+            Public Event PartnerRowChanging As PartnerRowChangeEventHandler
+            
+            Public Event PartnerRowChanged As PartnerRowChangeEventHandler
+            
+            Public Sub New()
+                MyBase.New
+                Me.TableName = "Partner"
+                Me.BeginInit
+                Me.InitClass
+                Me.EndInit
+            End Sub
+            
+            Friend Sub New(ByVal table As DataTable)
+                MyBase.New
+                Me.TableName = table.TableName
+                If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                    Me.CaseSensitive = table.CaseSensitive
+                End If
+                If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                    Me.Locale = table.Locale
+                End If
+                If (table.Namespace <> table.DataSet.Namespace) Then
+                    Me.Namespace = table.Namespace
+                End If
+                Me.Prefix = table.Prefix
+                Me.MinimumCapacity = table.MinimumCapacity
+            End Sub
+            
+            Protected Sub New(ByVal info As Runtime.Serialization.SerializationInfo, ByVal context As Runtime.Serialization.StreamingContext)
+                MyBase.New(info, context)
+                Me.InitVars
+            End Sub
+            
+            Public ReadOnly Property IDColumn() As DataColumn
+                Get
+                    Return Me.columnID
+                End Get
+            End Property
+            
+            Public ReadOnly Property PartnerNameColumn() As DataColumn
+                Get
+                    Return Me.columnPartnerName
+                End Get
+            End Property
+            
+            Public ReadOnly Property LogoColumn() As DataColumn
+                Get
+                    Return Me.columnLogo
+                End Get
+            End Property
+            
+            Public ReadOnly Property MinGewichtBeiEuropaletteColumn() As DataColumn
+                Get
+                    Return Me.columnMinGewichtBeiEuropalette
+                End Get
+            End Property
+            
+            Public ReadOnly Property Count() As Integer
+                Get
+                    Return Me.Rows.Count
+                End Get
+            End Property
+            
+            Default Public ReadOnly Property Item(ByVal index As Integer) As PartnerRow
+                Get
+                    Return CType(Me.Rows(index),PartnerRow)
+                End Get
+            End Property
             
             <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
             Public Event PartnerRowDeleting As PartnerRowChangeEventHandler
@@ -509,6 +803,368 @@ Namespace wsTarifrechner
                 Me.columnZone.DefaultValue = CType("",String)
             End Sub
             
+        End Class
+        
+        Public Class PropertiesRow
+            Inherits DataRow
+            
+            Private tableProperties As PropertiesDataTable
+            
+            Friend Sub New(ByVal rb As DataRowBuilder)
+                MyBase.New(rb)
+                Me.tableProperties = CType(Me.Table,PropertiesDataTable)
+            End Sub
+            
+            Public Property SystemOwner() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableProperties.SystemOwnerColumn),Integer)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'SystemOwner' in table 'Properties' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableProperties.SystemOwnerColumn) = value
+                End Set
+            End Property
+            
+            Public Property Version() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableProperties.VersionColumn),Integer)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'Version' in table 'Properties' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableProperties.VersionColumn) = value
+                End Set
+            End Property
+            
+            Public Property LastUpdate() As Date
+                Get
+                    Try 
+                        Return CType(Me(Me.tableProperties.LastUpdateColumn),Date)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'LastUpdate' in table 'Properties' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableProperties.LastUpdateColumn) = value
+                End Set
+            End Property
+            
+            Public Function IsVersionNull() As Boolean
+                Return Me.IsNull(Me.tableProperties.VersionColumn)
+            End Function
+        End Class
+        
+        Public Class PLZListeRow
+            Inherits DataRow
+            
+            Private tablePLZListe As PLZListeDataTable
+            
+            Friend Sub New(ByVal rb As DataRowBuilder)
+                MyBase.New(rb)
+                Me.tablePLZListe = CType(Me.Table,PLZListeDataTable)
+            End Sub
+            
+            Public Property ID() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tablePLZListe.IDColumn),Integer)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'ID' in table 'PLZListe' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablePLZListe.IDColumn) = value
+                End Set
+            End Property
+            
+            Public Property PLZ() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tablePLZListe.PLZColumn),String)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'PLZ' in table 'PLZListe' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablePLZListe.PLZColumn) = value
+                End Set
+            End Property
+            
+            Public Property Ort() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tablePLZListe.OrtColumn),String)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'Ort' in table 'PLZListe' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablePLZListe.OrtColumn) = value
+                End Set
+            End Property
+            
+            Public Property Bundesland() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tablePLZListe.BundeslandColumn),String)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'Bundesland' in table 'PLZListe' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tablePLZListe.BundeslandColumn) = value
+                End Set
+            End Property
+        End Class
+        
+        Public Class LaufzeitRow
+            Inherits DataRow
+            
+            Private tableLaufzeit As LaufzeitDataTable
+            
+            Friend Sub New(ByVal rb As DataRowBuilder)
+                MyBase.New(rb)
+                Me.tableLaufzeit = CType(Me.Table,LaufzeitDataTable)
+            End Sub
+            
+            Public Property PLZ() As String
+                Get
+                    Try 
+                        Return CType(Me(Me.tableLaufzeit.PLZColumn),String)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'PLZ' in table 'Laufzeit' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableLaufzeit.PLZColumn) = value
+                End Set
+            End Property
+            
+            Public Property Lieferzeit() As Integer
+                Get
+                    Try 
+                        Return CType(Me(Me.tableLaufzeit.LieferzeitColumn),Integer)
+                    Catch e As InvalidCastException
+                        Throw New StrongTypingException("The value for column 'Lieferzeit' in table 'Laufzeit' is DBNull.", e)
+                    End Try
+                End Get
+                Set
+                    Me(Me.tableLaufzeit.LieferzeitColumn) = value
+                End Set
+            End Property
+        End Class
+        
+        Public Class PartnerRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As PartnerRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As PartnerRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As PartnerRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
+        End Class
+        
+        Public Class ZonenlisteRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As ZonenlisteRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As ZonenlisteRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As ZonenlisteRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
+        End Class
+        
+        Public Class FormelklasseRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As FormelklasseRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As FormelklasseRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As FormelklasseRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
+        End Class
+        
+        Public Class PreislisteRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As PreislisteRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As PreislisteRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As PreislisteRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
+        End Class
+        
+        Public Class PaketRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As PaketRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As PaketRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As PaketRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
+        End Class
+        
+        Public Class PropertiesRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As PropertiesRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As PropertiesRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As PropertiesRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
+        End Class
+        
+        Public Class PLZListeRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As PLZListeRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As PLZListeRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As PLZListeRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
+        End Class
+        
+        Public Class LaufzeitRowChangeEvent
+            Inherits EventArgs
+            
+            Private eventRow As LaufzeitRow
+            
+            Private eventAction As DataRowAction
+            
+            Public Sub New(ByVal row As LaufzeitRow, ByVal action As DataRowAction)
+                MyBase.New
+                Me.eventRow = row
+                Me.eventAction = action
+            End Sub
+            
+            Public ReadOnly Property Row() As LaufzeitRow
+                Get
+                    Return Me.eventRow
+                End Get
+            End Property
+            
+            Public ReadOnly Property Action() As DataRowAction
+                Get
+                    Return Me.eventAction
+                End Get
+            End Property
         End Class
         
     End Class
