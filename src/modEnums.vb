@@ -7,6 +7,8 @@ End Enum
 ''' Formelklasse der Preisliste (Spalte Formelklasse). 3 ist die Anlieferung an die Airline.
 ''' </summary>
 Public Enum eFormelklasse
+    Volumengewicht = 1
+    Lademeter = 2
     Hebebuehne = 4
     Roentgen = 5
     Sniffing = 6

@@ -4,6 +4,10 @@
 <Collection("Dateien")>
 Public Class KonfigurationTests
 
+    Public Sub New()
+        Testumgebung.Vorbereiten()
+    End Sub
+
     <Fact>
     Public Sub fehlende_Konfiguration_wird_mit_Vorgaben_angelegt_und_gespeichert()
         Dim kundenDatei = AppDomain.CurrentDomain.BaseDirectory & "Files\customconfig.xml"
