@@ -630,324 +630,169 @@ Namespace wsTarifrechner
         AuthRequestError
     End Enum
     
-    Public Delegate Sub HelloWorldCompletedEventHandler(ByVal sender As Object, ByVal e As HelloWorldCompletedEventArgs)
-    
-    Public Class HelloWorldCompletedEventArgs
+    ''' <summary>
+    ''' Ergebnis eines Async-Aufrufs; Result wirft den Fehler des Aufrufs.
+    ''' </summary>
+    Public MustInherit Class CompletedEventArgs(Of T)
         Inherits System.ComponentModel.AsyncCompletedEventArgs
         
         Private results() As Object
         
-        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        Protected Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
             MyBase.New(exception, cancelled, userState)
             Me.results = results
         End Sub
         
-        Public ReadOnly Property Result() As String
+        Public ReadOnly Property Result() As T
             Get
                 Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
+                Return CType(Me.results(0),T)
             End Get
         End Property
+    End Class
+    
+    Public Delegate Sub HelloWorldCompletedEventHandler(ByVal sender As Object, ByVal e As HelloWorldCompletedEventArgs)
+    
+    Public Class HelloWorldCompletedEventArgs
+        Inherits CompletedEventArgs(Of String)
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(results, exception, cancelled, userState)
+        End Sub
     End Class
     
     Public Delegate Sub dummyCompletedEventHandler(ByVal sender As Object, ByVal e As dummyCompletedEventArgs)
     
     Public Class dummyCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of dsPreisliste)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As dsPreisliste
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),dsPreisliste)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub getServiceVersionCompletedEventHandler(ByVal sender As Object, ByVal e As getServiceVersionCompletedEventArgs)
     
     Public Class getServiceVersionCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of String)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As String
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),String)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub checkClientVersionCompletedEventHandler(ByVal sender As Object, ByVal e As checkClientVersionCompletedEventArgs)
     
     Public Class checkClientVersionCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub checkLauncherVersionCompletedEventHandler(ByVal sender As Object, ByVal e As checkLauncherVersionCompletedEventArgs)
     
     Public Class checkLauncherVersionCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub authorizeClientCompletedEventHandler(ByVal sender As Object, ByVal e As authorizeClientCompletedEventArgs)
     
     Public Class authorizeClientCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of eAccess)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As eAccess
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),eAccess)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub getDieselzuschlagCompletedEventHandler(ByVal sender As Object, ByVal e As getDieselzuschlagCompletedEventArgs)
     
     Public Class getDieselzuschlagCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Double)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Double
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Double)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub checkPriceVersionCompletedEventHandler(ByVal sender As Object, ByVal e As checkPriceVersionCompletedEventArgs)
     
     Public Class checkPriceVersionCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub requestAuthCompletedEventHandler(ByVal sender As Object, ByVal e As requestAuthCompletedEventArgs)
     
     Public Class requestAuthCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of eAuthResponse)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As eAuthResponse
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),eAuthResponse)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub setClientInfoCompletedEventHandler(ByVal sender As Object, ByVal e As setClientInfoCompletedEventArgs)
     
     Public Class setClientInfoCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of eAccess)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As eAccess
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),eAccess)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub setAccessCompletedEventHandler(ByVal sender As Object, ByVal e As setAccessCompletedEventArgs)
     
     Public Class setAccessCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub getClientsCompletedEventHandler(ByVal sender As Object, ByVal e As getClientsCompletedEventArgs)
     
     Public Class getClientsCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of dsConfig.dtMACDataTable)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As dsConfig.dtMACDataTable
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),dsConfig.dtMACDataTable)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub setAdminPassCompletedEventHandler(ByVal sender As Object, ByVal e As setAdminPassCompletedEventArgs)
     
     Public Class setAdminPassCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub isSetAdminPassCompletedEventHandler(ByVal sender As Object, ByVal e As isSetAdminPassCompletedEventArgs)
     
     Public Class isSetAdminPassCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub checkAdminPassCompletedEventHandler(ByVal sender As Object, ByVal e As checkAdminPassCompletedEventArgs)
     
     Public Class checkAdminPassCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
     Public Delegate Sub setClientDieselzuschlagCompletedEventHandler(ByVal sender As Object, ByVal e As setClientDieselzuschlagCompletedEventArgs)
     
     Public Class setClientDieselzuschlagCompletedEventArgs
-        Inherits System.ComponentModel.AsyncCompletedEventArgs
-        
-        Private results() As Object
-        
+        Inherits CompletedEventArgs(Of Boolean)
         Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
-            MyBase.New(exception, cancelled, userState)
-            Me.results = results
+            MyBase.New(results, exception, cancelled, userState)
         End Sub
-        
-        Public ReadOnly Property Result() As Boolean
-            Get
-                Me.RaiseExceptionIfNecessary
-                Return CType(Me.results(0),Boolean)
-            End Get
-        End Property
     End Class
     
 End Namespace

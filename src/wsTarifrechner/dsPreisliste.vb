@@ -959,20 +959,23 @@ Namespace wsTarifrechner
             End Property
         End Class
         
-        Public Class PartnerRowChangeEvent
+        ''' <summary>
+        ''' Row event argument class
+        ''' </summary>
+        Public MustInherit Class RowChangeEvent(Of TRow As DataRow)
             Inherits EventArgs
             
-            Private eventRow As PartnerRow
+            Private eventRow As TRow
             
             Private eventAction As DataRowAction
             
-            Public Sub New(ByVal row As PartnerRow, ByVal action As DataRowAction)
+            Protected Sub New(ByVal row As TRow, ByVal action As DataRowAction)
                 MyBase.New
                 Me.eventRow = row
                 Me.eventAction = action
             End Sub
             
-            Public ReadOnly Property Row() As PartnerRow
+            Public ReadOnly Property Row() As TRow
                 Get
                     Return Me.eventRow
                 End Get
@@ -983,188 +986,62 @@ Namespace wsTarifrechner
                     Return Me.eventAction
                 End Get
             End Property
+        End Class
+        
+        Public Class PartnerRowChangeEvent
+            Inherits RowChangeEvent(Of PartnerRow)
+            Public Sub New(ByVal row As PartnerRow, ByVal action As DataRowAction)
+                MyBase.New(row, action)
+            End Sub
         End Class
         
         Public Class ZonenlisteRowChangeEvent
-            Inherits EventArgs
-            
-            Private eventRow As ZonenlisteRow
-            
-            Private eventAction As DataRowAction
-            
+            Inherits RowChangeEvent(Of ZonenlisteRow)
             Public Sub New(ByVal row As ZonenlisteRow, ByVal action As DataRowAction)
-                MyBase.New
-                Me.eventRow = row
-                Me.eventAction = action
+                MyBase.New(row, action)
             End Sub
-            
-            Public ReadOnly Property Row() As ZonenlisteRow
-                Get
-                    Return Me.eventRow
-                End Get
-            End Property
-            
-            Public ReadOnly Property Action() As DataRowAction
-                Get
-                    Return Me.eventAction
-                End Get
-            End Property
         End Class
         
         Public Class FormelklasseRowChangeEvent
-            Inherits EventArgs
-            
-            Private eventRow As FormelklasseRow
-            
-            Private eventAction As DataRowAction
-            
+            Inherits RowChangeEvent(Of FormelklasseRow)
             Public Sub New(ByVal row As FormelklasseRow, ByVal action As DataRowAction)
-                MyBase.New
-                Me.eventRow = row
-                Me.eventAction = action
+                MyBase.New(row, action)
             End Sub
-            
-            Public ReadOnly Property Row() As FormelklasseRow
-                Get
-                    Return Me.eventRow
-                End Get
-            End Property
-            
-            Public ReadOnly Property Action() As DataRowAction
-                Get
-                    Return Me.eventAction
-                End Get
-            End Property
         End Class
         
         Public Class PreislisteRowChangeEvent
-            Inherits EventArgs
-            
-            Private eventRow As PreislisteRow
-            
-            Private eventAction As DataRowAction
-            
+            Inherits RowChangeEvent(Of PreislisteRow)
             Public Sub New(ByVal row As PreislisteRow, ByVal action As DataRowAction)
-                MyBase.New
-                Me.eventRow = row
-                Me.eventAction = action
+                MyBase.New(row, action)
             End Sub
-            
-            Public ReadOnly Property Row() As PreislisteRow
-                Get
-                    Return Me.eventRow
-                End Get
-            End Property
-            
-            Public ReadOnly Property Action() As DataRowAction
-                Get
-                    Return Me.eventAction
-                End Get
-            End Property
         End Class
         
         Public Class PaketRowChangeEvent
-            Inherits EventArgs
-            
-            Private eventRow As PaketRow
-            
-            Private eventAction As DataRowAction
-            
+            Inherits RowChangeEvent(Of PaketRow)
             Public Sub New(ByVal row As PaketRow, ByVal action As DataRowAction)
-                MyBase.New
-                Me.eventRow = row
-                Me.eventAction = action
+                MyBase.New(row, action)
             End Sub
-            
-            Public ReadOnly Property Row() As PaketRow
-                Get
-                    Return Me.eventRow
-                End Get
-            End Property
-            
-            Public ReadOnly Property Action() As DataRowAction
-                Get
-                    Return Me.eventAction
-                End Get
-            End Property
         End Class
         
         Public Class PropertiesRowChangeEvent
-            Inherits EventArgs
-            
-            Private eventRow As PropertiesRow
-            
-            Private eventAction As DataRowAction
-            
+            Inherits RowChangeEvent(Of PropertiesRow)
             Public Sub New(ByVal row As PropertiesRow, ByVal action As DataRowAction)
-                MyBase.New
-                Me.eventRow = row
-                Me.eventAction = action
+                MyBase.New(row, action)
             End Sub
-            
-            Public ReadOnly Property Row() As PropertiesRow
-                Get
-                    Return Me.eventRow
-                End Get
-            End Property
-            
-            Public ReadOnly Property Action() As DataRowAction
-                Get
-                    Return Me.eventAction
-                End Get
-            End Property
         End Class
         
         Public Class PLZListeRowChangeEvent
-            Inherits EventArgs
-            
-            Private eventRow As PLZListeRow
-            
-            Private eventAction As DataRowAction
-            
+            Inherits RowChangeEvent(Of PLZListeRow)
             Public Sub New(ByVal row As PLZListeRow, ByVal action As DataRowAction)
-                MyBase.New
-                Me.eventRow = row
-                Me.eventAction = action
+                MyBase.New(row, action)
             End Sub
-            
-            Public ReadOnly Property Row() As PLZListeRow
-                Get
-                    Return Me.eventRow
-                End Get
-            End Property
-            
-            Public ReadOnly Property Action() As DataRowAction
-                Get
-                    Return Me.eventAction
-                End Get
-            End Property
         End Class
         
         Public Class LaufzeitRowChangeEvent
-            Inherits EventArgs
-            
-            Private eventRow As LaufzeitRow
-            
-            Private eventAction As DataRowAction
-            
+            Inherits RowChangeEvent(Of LaufzeitRow)
             Public Sub New(ByVal row As LaufzeitRow, ByVal action As DataRowAction)
-                MyBase.New
-                Me.eventRow = row
-                Me.eventAction = action
+                MyBase.New(row, action)
             End Sub
-            
-            Public ReadOnly Property Row() As LaufzeitRow
-                Get
-                    Return Me.eventRow
-                End Get
-            End Property
-            
-            Public ReadOnly Property Action() As DataRowAction
-                Get
-                    Return Me.eventAction
-                End Get
-            End Property
         End Class
         
     End Class
