@@ -12,6 +12,8 @@ Public Module modStringKonstante
     Public Const msgReport_kann_nicht_geladen_werden As String = "Der Report kann nicht geladen werden."
     Public Const msgAuftragsvorlage_konnte_nicht_geladen_werden_Fehlermeldung_X As String = "Die Auftragsvorlage konnte nicht geladen werden. Fehlermeldung: {0}"
     Public Const msgPDF_Datei_konnte_nicht_erstellt_werden_Fehlermeldung As String = "Die PDF-Datei konnte nicht erstellt werden. Fehlermeldung: {0}"
+    Public Const logMsg_PDF_konnte_nicht_erstellt_werden As String = "PDF konnte nicht erstellt werden."
+    Public Const logMsgPDF_Datei_konnte_nicht_angezeigt_werden As String = "PDF-Datei konnte nicht angezeigt werden."
     Public Const msgPDF_Datei_konnte_nicht_angezeigt_werden_Fehler_X As String = "Die PDF-Datei konnte nicht angezeigt werden. Fehler: {0}"
     Public Const msgIhre_Daten_sind_nicht_vollständig_Bitte_geben_Sie_Ihre_Daten_ein As String = "Ihre Daten sind nicht vollständig. Bitte geben Sie Ihre Daten ein."
     Public Const msgClient_Daten_sind_fehlerhaft As String = "Die Client-Daten sind fehlerhaft."

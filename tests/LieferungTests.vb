@@ -174,4 +174,20 @@ Public Class LieferungTests
             Assert.Equal("-", uc.txtGesPreis.Text)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Eigentuemeransicht_zeigt_Fracht_Diesel_und_Gesamtpreis()
+        Dim l = neueLieferung("60311", 250, {1, 50, 40, 30})
+        Using uc As New ucPartner_Owneransicht
+            uc.partner = l.partners(2)
+            uc.compute()
+            Assert.Equal({80.0.ToString("N2"), (80 * 0.09).ToString("N2"), (80 * 1.09).ToString("N2")},
+                         {uc.txtFrachtpreis.Text, uc.txtDieselzuschlag.Text, uc.txtGesPreis.Text})
+            Assert.StartsWith("Zone: F1", uc.lblInfo.Text)
+            l.PLZ = "01067"
+            uc.compute()
+            Assert.StartsWith("Keine passende Zone", uc.lblInfo.Text)
+            Assert.Equal("-", uc.txtGesPreis.Text)
+        End Using
+    End Sub
 End Class
