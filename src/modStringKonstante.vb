@@ -6,6 +6,11 @@ Public Module modStringKonstante
     Public Const msgKeine_passende_PLZ_gefunden As String = "Keine passende PLZ gefunden."
     Public Const msgPLZListe_Und_X_Mehr As String = " und {0} mehr"
 
+    Public Const msgTarifserver_nicht_erreichbar As String = "Der Tarifserver ist nicht erreichbar. Bitte prüfen Sie Ihre Verbindung und die Proxy-Einstellungen."
+    Public Const msgZugang_noch_nicht_freigeschaltet As String = "Ihr Zugang wurde noch nicht freigeschaltet. Sie werden benachrichtigt, sobald er freigegeben ist."
+    Public Const msgClient_beim_Tarifserver_unbekannt As String = "Dieser Client ist beim Tarifserver nicht bekannt. Bitte wenden Sie sich an Ihren Ansprechpartner."
+    Public Const msgKein_Zugang As String = "Sie haben keinen Zugang zum Tarifrechner."
+
     Public Const AuftragPrintOutputFile As String = "Auftrag_{0}.pdf"
     Public Const msgVorlageFuerAuftragWirdHeruntergeladen As String = "Die Vorlage für den Auftrag fehlt und wird jetzt heruntergeladen."
     Public Const msgDruckvorgangWurdeAbgebrochen As String = "Der Druckvorgang wurde abgebrochen."

@@ -124,7 +124,7 @@ Public Class ucPartner
         isComputed = Not (tarif Is Nothing)
     End Sub
 
-    Private Sub setTheme(ByVal CustomerConfig As Tarifrechner.dsClientConfig.dtCustomerConfigRow)
+    Public Sub setTheme(ByVal CustomerConfig As Tarifrechner.dsClientConfig.dtCustomerConfigRow)
         ' FromWin32 reads the stored integer as a Win32 COLORREF in BGR order, not ARGB.
         pnlIcKutu.BackColor = ColorTranslator.FromWin32(CustomerConfig.Backcolor)
         pnlDisCerceve.BackColor = ColorTranslator.FromWin32(CustomerConfig.Backcolor)

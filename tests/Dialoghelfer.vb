@@ -1,7 +1,8 @@
 Imports System.Windows.Forms
 
 ''' <summary>
-''' Bedient modale Fenster, wie es ein Benutzer täte: Meldungsfenster werden gemerkt und geschlossen,
+''' Bedient modale Fenster, wie es ein Benutzer täte: Meldungsfenster werden gemerkt und geschlossen
+''' (Fragen mit Ja beantwortet),
 ''' jedes andere neue Fenster geht einmal an die übergebene Aktion (auf dem UI-Thread).
 ''' </summary>
 Public Class Dialoghelfer
@@ -23,7 +24,11 @@ Public Class Dialoghelfer
             If f.GetType.Name = "MessageBoxForm" Then
                 Dim feld = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                 Meldungen.Add(If(feld IsNot Nothing, CStr(feld.GetValue(f)), f.Text))
-                f.BeginInvoke(New Action(AddressOf f.Close))
+                ' Eine Frage wird mit Ja beantwortet, jede andere Meldung geschlossen.
+                Dim knoepfe = f.GetType.GetField("msgbox_buttons", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(f).ToString
+                f.BeginInvoke(New Action(Sub()
+                                             If knoepfe.StartsWith("YesNo") Then f.DialogResult = DialogResult.Yes Else f.Close()
+                                         End Sub))
             Else
                 f.BeginInvoke(New Action(Sub() aktion(f)))
             End If
