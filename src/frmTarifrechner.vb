@@ -26,7 +26,7 @@ Public Class frmTarifrechner
         Me.authClient = authClient
         Me.Text = "Tarifrechner"
         Me.Icon = cCustomerConfiguration.getIcon(cCustomerConfiguration.getConfig.Customer)
-        Me.Size = New Size(1000, 720)
+        Me.Size = New Size(1060, 720)
 
         Dim menu As New MenuStrip
         Dim extras As New ToolStripMenuItem("Extras")
@@ -72,11 +72,6 @@ Public Class frmTarifrechner
         Controls.Add(menu)
         MainMenuStrip = menu
         dgvPaket.DataSource = lieferung.Paket
-        For Each spalte In {"ID", "Laenge_Inch", "Breite_Inch", "Hoehe_Inch"}
-            dgvPaket.Columns(spalte).Visible = False
-        Next
-        dgvPaket.Columns("Volumengewicht").ReadOnly = True
-        dgvPaket.Columns("cbm").ReadOnly = True
         lieferung.stapel = CInt(numStapel.Value)
         mitBerechnen = True
         berechnen()
@@ -118,6 +113,12 @@ Public Class frmTarifrechner
     Private Sub cboZustellungBis_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboZustellungBis.SelectedIndexChanged
         lieferung.ZustellungBis = CType(cboZustellungBis.SelectedItem, eZustellungBis)
         berechnen()
+    End Sub
+
+    Private Sub dgvPaket_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgvPaket.DataBindingComplete
+        For Each spalte In {"ID", "Laenge_Inch", "Breite_Inch", "Hoehe_Inch"}
+            If dgvPaket.Columns.Contains(spalte) Then dgvPaket.Columns(spalte).Visible = False
+        Next
     End Sub
 
     Private Sub dgvPaket_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles dgvPaket.CellValueChanged
