@@ -58,7 +58,8 @@ Public Class cPartner
         If zone Is Nothing Then Exit Sub
 
         Dim formel As eFormelklasse = If(partner.ID = PartnerLademeter, eFormelklasse.Lademeter, eFormelklasse.Volumengewicht)
-        Dim wert = Str(getStaffelwert())
+        Dim staffelwert = getStaffelwert()
+        Dim wert = Str(staffelwert)
         Dim filter As String = String.Format("PartnerID = {0} AND Zone = '{1}' AND Formelklasse = {2}", partner.ID, zone.Zone.Replace("'", "''"), CInt(formel))
         gueltigeVolumengewicht = CType(cDatatableUtils.selectRow(ds.Preisliste, filter & " AND GueltigAbVG < " & wert & " AND GueltigBisVG >= " & wert), dsPreisliste.PreislisteRow)
         If gueltigeVolumengewicht Is Nothing Then Exit Sub
@@ -67,7 +68,7 @@ Public Class cPartner
             ' Sockel (größte ungerasterte Staffel vor dem Raster) plus jedes volle Raster darüber.
             Dim sockel = ds.Preisliste.Select(filter & " AND GewichtRaster = 0 AND GueltigAbVG < " & Str(gueltigeVolumengewicht.GueltigAbVG), "GueltigAbVG DESC")
             If sockel.Length > 0 Then
-                Dim anzRaster = Math.Truncate((getStaffelwert() - gueltigeVolumengewicht.GueltigAbVG) / gueltigeVolumengewicht.GewichtRaster)
+                Dim anzRaster = Math.Truncate((staffelwert - gueltigeVolumengewicht.GueltigAbVG) / gueltigeVolumengewicht.GewichtRaster)
                 preis_VolGew = CType(sockel(0), dsPreisliste.PreislisteRow).Preis + anzRaster * gueltigeVolumengewicht.Preis
             End If
         Else

@@ -49,10 +49,8 @@ Public Class cPreislisteManager
                 File.Delete(globalen.mapFileToAppFolder("Data\Preisliste.xml"))
             End If
             ' This replaces only the file on disk. ds keeps the old data until a new instance
-            ' reads the file. Timeout is 10000 ms, and cancelling throws. Mono's progress dialog
-            ' cannot be created, so it is shown only on .NET.
-            My.Computer.Network.DownloadFile(cCustomerConfiguration.getConfig.wsRoot & "/Data/Preisliste.xml",
-                                             globalen.mapFileToAppFolder("Data\Preisliste.xml"), "", "", Type.GetType("Mono.Runtime") Is Nothing, 10000, True, FileIO.UICancelOption.ThrowException)
+            ' reads the file.
+            globalen.DownloadVomTarifserver("Data/Preisliste.xml", "Data\Preisliste.xml")
         End If
     End Sub
 

@@ -30,9 +30,7 @@ Public Class frmAutoupdate
         Try
             For Each datei In dateien
                 zeige("Lade " & datei & " ...")
-                ' Mono kann den Fortschrittsdialog nicht anlegen, er erscheint nur unter .NET.
-                My.Computer.Network.DownloadFile(cCustomerConfiguration.getConfig.wsRoot & "/" & datei, mapFileToAppFolder(datei), "", "",
-                                                 Type.GetType("Mono.Runtime") Is Nothing, 10000, True, FileIO.UICancelOption.ThrowException)
+                DownloadVomTarifserver(datei, datei)
             Next
             zeige("Fertig: " & String.Join(", ", dateien))
             If schliessenNachDownload Then Close()

@@ -24,8 +24,9 @@ Public Class frmTarifrechner
 
     Public Sub New(authClient As cAuthClient, access As eAccess)
         Me.authClient = authClient
+        Dim kunde = cCustomerConfiguration.getConfig
         Me.Text = "Tarifrechner"
-        Me.Icon = cCustomerConfiguration.getIcon(cCustomerConfiguration.getConfig.Customer)
+        Me.Icon = cCustomerConfiguration.getIcon(kunde.Customer)
         Me.Size = New Size(1060, 720)
 
         Dim menu As New MenuStrip
@@ -43,25 +44,26 @@ Public Class frmTarifrechner
                                     New Label With {.Text = "Gewicht (kg):", .AutoSize = True}, txtKG,
                                     New Label With {.Text = "Stapelfaktor:", .AutoSize = True}, numStapel,
                                     New Label With {.Text = "Packstücke:", .AutoSize = True}, dgvPaket})
-        For Each zuschlag In {"Sonderfahrt", "AnlieferungAirline", "Hebebuehne", "Gefahrgut", "Roentgen", "Sniffing", "Nachnahme", "Kewill", "Befoerderungspapier"}
-            Dim chk As New CheckBox With {.Text = zuschlag.Replace("AnlieferungAirline", "Anlieferung Airline").Replace("Hebebuehne", "Hebebühne").
-                                                  Replace("Roentgen", "Röntgen").Replace("Befoerderungspapier", "Beförderungspapier"), .AutoSize = True}
-            Dim name = zuschlag
-            AddHandler chk.CheckedChanged, Sub() zuschlagGeaendert(name, chk.Checked)
-            chkZuschlag.Add(zuschlag, chk)
+        ' Eigenschaft von cLieferung und Beschriftung
+        For Each zuschlag In {("Sonderfahrt", "Sonderfahrt"), ("AnlieferungAirline", "Anlieferung Airline"), ("Hebebuehne", "Hebebühne"),
+                              ("Gefahrgut", "Gefahrgut"), ("Roentgen", "Röntgen"), ("Sniffing", "Sniffing"), ("Nachnahme", "Nachnahme"),
+                              ("Kewill", "Kewill"), ("Befoerderungspapier", "Beförderungspapier")}
+            Dim chk As New CheckBox With {.Text = zuschlag.Item2, .AutoSize = True}
+            AddHandler chk.CheckedChanged, Sub() zuschlagGeaendert(zuschlag.Item1, chk.Checked)
+            chkZuschlag.Add(zuschlag.Item1, chk)
             eingaben.Controls.Add(chk)
         Next
         eingaben.Controls.AddRange({New Label With {.Text = "Zustellung bis:", .AutoSize = True}, cboZustellungBis})
         cboZustellungBis.DataSource = [Enum].GetValues(GetType(eZustellungBis))
 
         Dim ansicht As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .AutoScroll = True}
-        ucOwner.setCustomer(cCustomerConfiguration.getConfig)
+        ucOwner.setCustomer(kunde)
         ucOwner.setAccessMode(access)
         ansicht.Controls.Add(ucOwner)
-        For Each dr As dsPreisliste.PartnerRow In lieferung.preisManager.ds.Partner
+        For Each partner In lieferung.partners.Values
             Dim uc As New ucPartner
-            uc.Partner = lieferung.partners(dr.ID)
-            uc.setTheme(cCustomerConfiguration.getConfig)
+            uc.Partner = partner
+            uc.setTheme(kunde)
             uc.Visible = False
             ucPartners.Add(uc)
             ansicht.Controls.Add(uc)

@@ -172,6 +172,15 @@ Public Module globalen
   End Function
 
   ''' <summary>
+  ''' Lädt eine Datei von wsRoot des Tarifservers in den Anwendungsordner. Timeout is 10000 ms,
+  ''' and cancelling throws. Mono's progress dialog cannot be created, so it is shown only on .NET.
+  ''' </summary>
+  Public Sub DownloadVomTarifserver(serverPfad As String, zielDatei As String)
+    My.Computer.Network.DownloadFile(cCustomerConfiguration.getConfig.wsRoot & "/" & serverPfad, mapFileToAppFolder(zielDatei), "", "",
+                                     Type.GetType("Mono.Runtime") Is Nothing, 10000, True, FileIO.UICancelOption.ThrowException)
+  End Sub
+
+  ''' <summary>
   ''' Prints the elapsed ticks (100 ns each) since the previous call. start = True only resets the
   ''' clock.
   ''' </summary>

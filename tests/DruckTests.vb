@@ -66,13 +66,7 @@ Public Class DruckTests
     End Function
 
     Private Shared Function lieferung() As cLieferung
-        Dim l As New cLieferung
-        l.stapel = 1
-        Call New cPaket(l.Paket.AddPaketRow(1, 50, 40, 30, 0, 0, 0, 0, 0)).calculate()
-        l.volumenGewichtMayChanged()
-        l.KG = 250
-        l.PLZ = "60311"
-        Return l
+        Return LieferungTests.neueLieferung("60311", 250, {1, 50, 40, 30})
     End Function
 
     <Fact>

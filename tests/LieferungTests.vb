@@ -9,7 +9,7 @@ Public Class LieferungTests
         Testumgebung.Vorbereiten()
     End Sub
 
-    Private Shared Function neueLieferung(plz As String, kg As Double, ParamArray pakete As Double()()) As cLieferung
+    Friend Shared Function neueLieferung(plz As String, kg As Double, ParamArray pakete As Double()()) As cLieferung
         cCustomerConstants.SetConstants(eCustomer.WelrivexInternational)
         globalen.clientDieselZuschlag = 0.09
         Dim l As New cLieferung

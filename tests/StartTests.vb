@@ -29,12 +29,17 @@ Public Class StartTests
     End Sub
 
     ''' <summary>
-    ''' Monos DataGridView übernimmt keine Zeile, die einer Tabelle eines DataSets im Code
-    ''' hinzugefügt wird; neu gebunden zeigt er sie.
+    ''' Gibt PLZ, 250 kg und ein Packstück (2 × 50×40×30) ins Hauptfenster ein. Monos DataGridView
+    ''' übernimmt keine Zeile, die einer Tabelle eines DataSets im Code hinzugefügt wird; neu
+    ''' gebunden zeigt er sie, dann geht die Colli-Zahl durch das Raster.
     ''' </summary>
-    Private Shared Sub neuBinden(haupt As frmTarifrechner)
+    Private Shared Sub sendungEingeben(haupt As frmTarifrechner, plz As String)
+        haupt.txtPLZ.Text = plz
+        haupt.txtKG.Text = "250"
+        haupt.lieferung.Paket.AddPaketRow(1, 50, 40, 30, 0, 0, 0, 0, 0)
         haupt.dgvPaket.DataSource = Nothing
         haupt.dgvPaket.DataSource = haupt.lieferung.Paket
+        haupt.dgvPaket.Rows(0).Cells("Colli").Value = 2
     End Sub
 
     ''' <summary>
@@ -74,11 +79,7 @@ Public Class StartTests
         Dim werte As New Dictionary(Of String, Object)
         Dim meldungen = starten(Sub(f)
                                     Dim haupt = CType(f, frmTarifrechner)
-                                    haupt.txtPLZ.Text = "60311"
-                                    haupt.txtKG.Text = "250"
-                                    haupt.lieferung.Paket.AddPaketRow(1, 50, 40, 30, 0, 0, 0, 0, 0)
-                                    neuBinden(haupt)
-                                    haupt.dgvPaket.Rows(0).Cells("Colli").Value = 2
+                                    sendungEingeben(haupt, "60311")
                                     werte("Ort") = haupt.lblOrt.Text
                                     werte("Volumengewicht") = haupt.dgvPaket.Rows(0).Cells("Volumengewicht").Value
                                     werte("Nahverkehr") = haupt.ucOwner.lblPartnerName.Text
@@ -108,11 +109,7 @@ Public Class StartTests
                     Select Case True
                         Case TypeOf f Is frmTarifrechner
                             Dim haupt = CType(f, frmTarifrechner)
-                            haupt.txtPLZ.Text = "10115"
-                            haupt.txtKG.Text = "250"
-                            haupt.lieferung.Paket.AddPaketRow(1, 50, 40, 30, 0, 0, 0, 0, 0)
-                            neuBinden(haupt)
-                            haupt.dgvPaket.Rows(0).Cells("Colli").Value = 2
+                            sendungEingeben(haupt, "10115")
                             Dim owner = haupt.ucOwner
                             werte("Gesamt") = owner.txtGesPreis.Text
                             werte("Frachtpreis gesperrt") = owner.txtFrachtpreis.ReadOnly
