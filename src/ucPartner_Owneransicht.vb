@@ -204,7 +204,7 @@ Public Class ucPartner_Owneransicht
 
     Public Sub setAccessMode(ByVal accesMode As wsTarifrechner.eAccess)
         mAccess = accesMode
-        txtFrachtpreis.ReadOnly = Not (mAccess = wsTarifrechner.eAccess.Admin Or 10)
+        txtFrachtpreis.ReadOnly = Not (mAccess = wsTarifrechner.eAccess.Admin Or mAccess = wsTarifrechner.eAccess.Mitarbeiter)
 
         If isDieselzuschlagManuell() Then
             numDieselzuschlag.Visible = True
