@@ -75,6 +75,8 @@ Public Class frmTarifrechner
         MainMenuStrip = menu
         dgvPaket.DataSource = lieferung.Paket
         lieferung.stapel = CInt(numStapel.Value)
+        ' Erst nach dem Aufbau von ucOwner: dessen InitializeComponent schreibt die 9 % des Designers hinein.
+        globalen.clientDieselZuschlag = authClient.getDieselzuschlag()
         mitBerechnen = True
         berechnen()
     End Sub

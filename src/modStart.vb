@@ -1,6 +1,6 @@
 ''' <summary>
-''' Start des Tarifrechners: Kundenkonstanten, Zugang beim Tarifserver, Preisliste und Dieselzuschlag,
-''' dann das Hauptfenster.
+''' Start des Tarifrechners: Kundenkonstanten, Zugang beim Tarifserver und Preisliste, dann das
+''' Hauptfenster (es holt den Dieselzuschlag des Clients).
 ''' </summary>
 Public Module modStart
 
@@ -42,7 +42,6 @@ Public Module modStart
         End Select
 
         Call New cPreislisteManager().renewPreislisteAusWebservice()
-        globalen.clientDieselZuschlag = authClient.getDieselzuschlag()
         Application.Run(New frmTarifrechner(authClient, access))
     End Sub
 End Module

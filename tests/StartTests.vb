@@ -102,6 +102,28 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Dieselzuschlag_des_Clients_gilt_ab_Start_Mitarbeiter_darf_Frachtpreis_aendern()
+        Dim admin = freigeschalteterClient(eAccess.Admin)
+        Dim clientID = freigeschalteterClient(eAccess.Kunde).firstRow.ClientID
+        Assert.True(admin.setClientDieselzuschlag(clientID, 0.12))
+        Dim werte As New List(Of String)
+        For Each stufe In {eAccess.Kunde, eAccess.Mitarbeiter}
+            BetreiberSetztZugang(clientID, stufe)
+            starten(Sub(f)
+                        Dim haupt = CType(f, frmTarifrechner)
+                        sendungEingeben(haupt, "10115")
+                        Dim owner = haupt.ucOwner
+                        werte.Add(String.Join(" | ", stufe, owner.lblDieselzuschlag.Text, If(owner.numDieselzuschlag.Visible, CStr(owner.numDieselzuschlag.Value), "-"),
+                                              If(owner.txtFrachtpreis.ReadOnly, "gesperrt", "frei"), owner.txtGesPreis.Text))
+                        haupt.Close()
+                    End Sub)
+        Next
+        Dim gesamt = (100 * 1.12).ToString("N2")
+        Assert.Equal({"Kunde | Dieselzuschlag (12%): | - | gesperrt | " & gesamt,
+                      "Mitarbeiter | Dieselzuschlag: | 12 | frei | " & gesamt}, werte)
+    End Sub
+
+    <Fact>
     Public Sub Admin_aendert_Frachtpreis_Dieselzuschlag_Profil_und_Passwort()
         Dim admin = freigeschalteterClient(eAccess.Admin)
         Dim werte As New Dictionary(Of String, Object)
