@@ -15,7 +15,7 @@ Public Class frmTarifrechner
     Friend lblOrt As New Label With {.AutoSize = True, .MaximumSize = New Size(330, 0)}
     Friend WithEvents txtKG As New TextBox With {.Width = 70}
     Friend WithEvents numStapel As New NumericUpDown With {.Width = 50, .Minimum = 1, .Maximum = 10, .Value = 1}
-    Friend WithEvents dgvPaket As New DataGridView With {.Width = 330, .Height = 140}
+    Friend WithEvents dgvPaket As New PaketGrid With {.Width = 330, .Height = 140}
     Friend WithEvents cboZustellungBis As New ComboBox With {.Width = 200, .DropDownStyle = ComboBoxStyle.DropDownList}
     Friend ReadOnly chkZuschlag As New Dictionary(Of String, CheckBox)
     Friend ucOwner As New ucPartner_Owneransicht
@@ -160,4 +160,33 @@ Public Class frmTarifrechner
                                    End If
                                End Sub))
     End Sub
+
+    ''' <summary>
+    ''' Raster der Packstücke. Monos DataGridView legt beim Betreten der neuen Zeile über AddNew eine
+    ''' Zeile an, übernimmt sie dabei mit ihren Vorgabewerten in die Tabelle und schreibt die Eingaben in
+    ''' eine zweite. Unter Mono entsteht die Zeile der Tabelle deshalb erst mit der ersten Eingabe.
+    ''' </summary>
+    Friend Class PaketGrid
+        Inherits DataGridView
+        Private Shared ReadOnly unterMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+            If Not unterMono Then MyBase.OnUserAddedRow(e)
+        End Sub
+
+        Protected Overrides Sub OnCellBeginEdit(e As DataGridViewCellCancelEventArgs)
+            If Not unterMono OrElse Not Rows(e.RowIndex).IsNewRow Then
+                MyBase.OnCellBeginEdit(e)
+                Exit Sub
+            End If
+            e.Cancel = True
+            Dim tabelle = CType(DataSource, DataTable)
+            tabelle.Rows.Add(tabelle.NewRow())
+            ' Mono hängt die Zeile hinter die neue Zeile; diese kommt wieder ans Ende.
+            AllowUserToAddRows = False
+            AllowUserToAddRows = True
+            CurrentCell = Rows(NewRowIndex - 1).Cells(e.ColumnIndex)
+            BeginEdit(True)
+        End Sub
+    End Class
 End Class

@@ -102,6 +102,36 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub Jedes_Packstueck_in_der_neuen_Zeile_des_Rasters_wird_eine_Zeile()
+        freigeschalteterClient(eAccess.Kunde)
+        Dim zeilen As New List(Of String)
+        Dim anzahl As String = Nothing
+        starten(Sub(f)
+                    Dim haupt = CType(f, frmTarifrechner)
+                    Dim raster = haupt.dgvPaket
+                    haupt.txtPLZ.Text = "10115"
+                    haupt.txtKG.Text = "250"
+                    For Each paket In {({"2", "120", "80", "100"}), ({"3", "60", "40", "50"})}
+                        ' Klick in die neue Zeile, dann Spalte für Spalte tippen
+                        raster.CurrentCell = raster.Rows(raster.NewRowIndex).Cells("Colli")
+                        For i = 0 To 3
+                            raster.CurrentCell = raster.Rows(raster.CurrentCell.RowIndex).Cells({"Colli", "Laenge", "Breite", "Hoehe"}(i))
+                            raster.BeginEdit(True)
+                            raster.EditingControl.Text = paket(i)
+                            raster.EndEdit()
+                        Next
+                    Next
+                    anzahl = haupt.ucOwner.txtGesPaket.Text
+                    For Each zeile In haupt.lieferung.Paket
+                        zeilen.Add(String.Join(" ", zeile.Colli, zeile.Laenge, zeile.Breite, zeile.Hoehe))
+                    Next
+                    haupt.Close()
+                End Sub)
+        Assert.Equal({"2 120 80 100", "3 60 40 50"}, zeilen)
+        Assert.Equal("5", anzahl)
+    End Sub
+
+    <Fact>
     Public Sub Dieselzuschlag_des_Clients_gilt_ab_Start_Mitarbeiter_darf_Frachtpreis_aendern()
         Dim admin = freigeschalteterClient(eAccess.Admin)
         Dim clientID = freigeschalteterClient(eAccess.Kunde).firstRow.ClientID
