@@ -8,13 +8,15 @@ Public Class KW
   End Sub
   ''' <summary>
   ''' Returns the year followed by a two-digit week. Dates from Monday of next year's week 1 count
-  ''' as week 01 of next year.
+  ''' as week 01 of next year, dates before Monday of this year's week 1 as last year's last week.
   ''' </summary>
   Public Function DateToWeek(dDate As Date) As String
     Dim dJan1 As Date = CalendarWeek(1, dDate.Year)
     Dim dJan12 As Date = CalendarWeek(1, dDate.Year + 1)
     If dDate >= dJan12 Then
       DateToWeek = CInt(dDate.Year + 1) & "01"
+    ElseIf dDate < dJan1 Then
+      DateToWeek = CInt(dDate.Year - 1) & Format(CInt(dDate.Subtract(CalendarWeek(1, dDate.Year - 1)).Days) \ 7 + 1, "00")
     Else
       DateToWeek = CInt(dDate.Year) & Format(CInt(dDate.Subtract(dJan1).Days) \ 7 + 1, "00")
     End If

@@ -15,7 +15,10 @@ Public MustInherit Class cConfigurationBase(Of dtClass As DataTable, drClass As 
         Try
             'Lade Konfiguration
             dt.ReadXml(ConfigFile)
+            dt.AcceptChanges()
             setDefaults(dt.Rows(0))
+            'Ergänzte Vorgaben speichern
+            If dt.Rows(0).RowState = DataRowState.Modified Then save()
         Catch ex As Exception
             'Fehler, Konfiguration neu anlegen
             Try
@@ -26,7 +29,7 @@ Public MustInherit Class cConfigurationBase(Of dtClass As DataTable, drClass As 
                 save()
             Catch ex3 As Exception
                 MsgBox(String.Format(modStringKonstante.msgKonfigurationsdatei_konnte_nicht_erstellt_werden, ex3.Message), MsgBoxStyle.Critical)
-                globalen.AddErrorLog(Me, System.Reflection.MethodBase.GetCurrentMethod, ex, "", Nothing)
+                globalen.AddErrorLog(Me, System.Reflection.MethodBase.GetCurrentMethod, ex3, "", Nothing)
             End Try
         End Try
 

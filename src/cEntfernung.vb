@@ -16,6 +16,8 @@ Public Class cEntfernung
         If EntfernungWorker IsNot Nothing Then
             If EntfernungWorker.IsBusy Then
                 EntfernungWorker.CancelAsync()
+                ' Der alte Worker gibt sich nach dem Abbruch selbst frei.
+                AddHandler EntfernungWorker.RunWorkerCompleted, AddressOf EntfernungWorker_RunWorkerCompleted
             Else
                 EntfernungWorker.Dispose()
             End If

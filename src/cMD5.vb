@@ -83,6 +83,8 @@ Public Class cMD5
             End If
 
         End While
+        sr1.Close()
+        sr2.Close()
         Return counter
     End Function
     ''' <summary>

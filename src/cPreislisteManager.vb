@@ -45,12 +45,13 @@ Public Class cPreislisteManager
         ' Version 0 is sent when there is no file or no stored version.
         Dim isUpToDate As Boolean = cAuthClient.wsTarif.checkPriceVersion(cAuthClient.getMACAdresses, PreisVersion)
         If isUpToDate = False Then
+            ' The old file is replaced only after the download succeeded. This replaces only the
+            ' file on disk. ds keeps the old data until a new instance reads the file.
+            globalen.DownloadVomTarifserver("Data/Preisliste.xml", "Data\Preisliste.neu.xml")
             If File.Exists(globalen.mapFileToAppFolder("Data\Preisliste.xml")) Then
                 File.Delete(globalen.mapFileToAppFolder("Data\Preisliste.xml"))
             End If
-            ' This replaces only the file on disk. ds keeps the old data until a new instance
-            ' reads the file.
-            globalen.DownloadVomTarifserver("Data/Preisliste.xml", "Data\Preisliste.xml")
+            File.Move(globalen.mapFileToAppFolder("Data\Preisliste.neu.xml"), globalen.mapFileToAppFolder("Data\Preisliste.xml"))
         End If
     End Sub
 

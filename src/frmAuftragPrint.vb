@@ -112,9 +112,12 @@ Public Class frmAuftragPrint
 
         Catch ex As Microsoft.Reporting.WinForms.LocalProcessingException
             AddErrorLog(Me, System.Reflection.MethodBase.GetCurrentMethod, ex.InnerException, logMsg_PDF_konnte_nicht_erstellt_werden)
+            MsgBox(String.Format(msgPDF_Datei_konnte_nicht_erstellt_werden_Fehlermeldung, ex.InnerException.Message), MsgBoxStyle.OkOnly)
+            Exit Sub
         Catch ex As Exception
             AddErrorLog(Me, System.Reflection.MethodBase.GetCurrentMethod, ex, "PDF konnte nicht erstellt werden.")
             MsgBox(String.Format(msgPDF_Datei_konnte_nicht_erstellt_werden_Fehlermeldung, ex.Message), MsgBoxStyle.OkOnly)
+            Exit Sub
         Finally
             If Not IsNothing(fs) Then
                 fs.Close()

@@ -191,7 +191,7 @@ Public Class frmRegisterClient
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-        Handles txtProxyAddress.TextChanged, txtProxyDomain.TextChanged
+        Handles txtProxyAddress.TextChanged, txtProxyDomain.TextChanged, txtProxyUser.TextChanged, txtProxyPass.TextChanged
         isChangedProxy = True
     End Sub
 

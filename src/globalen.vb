@@ -124,8 +124,8 @@ Public Module globalen
         rowNew = ""
         Continue For
       ElseIf word.Contains(vbNewLine) Then
-        ' The word contains a full CRLF, so the split always gives at least three parts. For "a"
-        ' CR LF "b" it gives {"a", "", "b"}, and index 2 is the text after the break.
+        ' The word contains a full CRLF, so wordsCR(0) is the text before the first break. The
+        ' rest of the word, further breaks included, starts the next row.
         Dim wordsCR() As String = word.Split(New Char() {CChar(vbCr), CChar(vbLf)})
         textWidth = getTextWidth(testLabel, rowNew & seperator & wordsCR(0))
         If textWidth > maxWindith Then
@@ -133,7 +133,7 @@ Public Module globalen
         Else
           rowAll &= rowNew & wordsCR(0) & vbNewLine
         End If
-        rowNew = wordsCR(2)
+        rowNew = word.Substring(word.IndexOf(vbNewLine) + vbNewLine.Length)
         Continue For
       End If
 
@@ -160,6 +160,7 @@ Public Module globalen
 
     g = ctrl.CreateGraphics()
     getTextWidth = g.MeasureString(text, ctrl.Font).Width
+    g.Dispose()
   End Function
 
   ''' <summary>
@@ -326,6 +327,8 @@ Public Module globalen
         dr.Table.Columns.Add(field, GetType(String))
       ElseIf TypeOf (val) Is Date Then
         dr.Table.Columns.Add(field, GetType(Date))
+      Else
+        dr.Table.Columns.Add(field, val.GetType)
       End If
     End If
     dr.Item(field) = val
@@ -366,8 +369,9 @@ Public Module globalen
   End Function
   ''' <summary>Berechnen, welche WochenNummer ein Datum enthält.</summary>
   Public Function Date_Date2Week(d As Date) As Integer
-    ' Weeks start on Monday, and week 1 is the first with at least four days in the new year.
-    Return DatePart(DateInterval.WeekOfYear, d, FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
+    ' Weeks start on Monday, and week 1 is the first with at least four days in the new year. The
+    ' Thursday of the week decides, since DatePart gives 53 for late December days of week 1.
+    Return DatePart(DateInterval.WeekOfYear, Date_HaftaBasi(d).AddDays(3), FirstDayOfWeek.Monday, FirstWeekOfYear.FirstFourDays)
   End Function
   ''' <summary>
   ''' Monday of the ISO-style week, since January 4 always falls in week 1. wd counts Monday as 1
@@ -433,6 +437,8 @@ Public Module globalen
   'BBCode nach HTML konvertieren.
   Public Function Convert_BBCodetoHTML(BBCode As String) As String
     Dim HTMLCode As String = BBCode
+    'Selbstschliessende HTML Elemente ([br/]), deren "[" nicht maskiert ist
+    HTMLCode = Text.RegularExpressions.Regex.Replace(HTMLCode, "(?<!/)(\[[^\[\]]*)/\]", "$1/>")
     'Spezielle BBCode Zeichen
     HTMLCode = HTMLCode.Replace("/[", "%%ECK_AUF%%")
     HTMLCode = HTMLCode.Replace("/]", "%%ECK_ZU%%")

@@ -220,6 +220,7 @@ Public Class ucPartner_Owneransicht
 
             Dim _print As New frmAuftragPrint(Me.partner)
             _print.ShowDialog()
+            _print.Dispose()
         Catch ex As IO.FileNotFoundException
             'Verzeichniss nicht gefunden!
             'oder Datei nicht gefunden

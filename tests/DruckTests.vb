@@ -109,6 +109,20 @@ Public Class DruckTests
     End Sub
 
     <Fact>
+    Public Sub unlesbare_Vorlage_meldet_den_Fehler_und_oeffnet_kein_PDF()
+        registrieren()
+        File.WriteAllText(globalen.mapFileToAppFolder("rptAuftrag.rdlc"), "kaputt")
+        Dim meldungen As List(Of String) = Nothing
+        Try
+            Assert.Null(drucken(lieferung(), Function(a) New Dialoghelfer(a), meldungen))
+        Finally
+            File.Delete(globalen.mapFileToAppFolder("rptAuftrag.rdlc"))
+        End Try
+        Assert.Contains(meldungen, Function(m) m.StartsWith(String.Format(modStringKonstante.msgPDF_Datei_konnte_nicht_erstellt_werden_Fehlermeldung, "")))
+        Assert.DoesNotContain(meldungen, Function(m) m.StartsWith(String.Format(modStringKonstante.msgPDF_Datei_konnte_nicht_angezeigt_werden_Fehler_X, "")))
+    End Sub
+
+    <Fact>
     Public Sub unvollstaendiges_Profil_fragt_nach_und_Abbrechen_bricht_den_Druck_ab()
         registrieren(fax:=Nothing)
         Dim meldungen As List(Of String) = Nothing

@@ -1,7 +1,7 @@
 Imports System.Text
 
 ''' <summary>
-''' Regeln der Hilfsklassen: Kalenderwochen, SQL-Literale, CRC32, BBCode, MD5, cCrypt und cDatatableUtils.
+''' Regeln der Hilfsklassen: Kalenderwochen, SQL-Literale, CRC32, BBCode, Tooltips, MD5, cCrypt und cDatatableUtils.
 ''' </summary>
 Public Class HelferTests
 
@@ -10,7 +10,10 @@ Public Class HelferTests
         Assert.Equal("2026 KW51", New KW(New Date(2026, 12, 14)).ag)
         ' Ab dem Montag der Woche 1 des Folgejahres zählt das neue Jahr.
         Assert.Equal("2025 KW01", New KW(New Date(2024, 12, 30)).ag)
+        ' Vor dem Montag der Woche 1 zählt die letzte Woche des Vorjahres.
+        Assert.Equal("2026 KW53", New KW(New Date(2027, 1, 1)).ag)
         Assert.Equal(51, globalen.Date_Date2Week(New Date(2026, 12, 14)))
+        Assert.Equal(1, globalen.Date_Date2Week(New Date(2024, 12, 30)))
         Assert.Equal(New Date(2025, 12, 29), globalen.Date_Week2Date(1, 2026))
         Assert.Equal(New Date(2026, 12, 14, 9, 30, 0), globalen.Date_HaftaBasi(New Date(2026, 12, 20, 9, 30, 0)))
     End Sub
@@ -35,6 +38,13 @@ Public Class HelferTests
         File.Delete(datei)
         Assert.Equal("", globalen.GetCRC32(datei))
         Assert.Equal("900150983CD24FB0D6963F7D28E17F72", cMD5.GetMD5FromString("abc"))
+        Dim zweite = Path.GetTempFileName()
+        File.WriteAllText(zweite, "12345", Encoding.ASCII)
+        Assert.Equal(5, cMD5.compareFiles(zweite, zweite))
+        ' Beide Dateien sind danach wieder frei.
+        Using New FileStream(zweite, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+        End Using
+        File.Delete(zweite)
     End Sub
 
     <Fact>
@@ -43,6 +53,14 @@ Public Class HelferTests
         Dim bb = globalen.Convert_HTMLtoBBCode(html)
         Assert.Equal("[b]Preis /[netto/][/b]", bb)
         Assert.Equal(html, globalen.Convert_BBCodetoHTML(bb))
+        Dim umbruch = "<p>Zeile 1<br/>Zeile 2</p>"
+        Assert.Equal(umbruch, globalen.Convert_BBCodetoHTML(globalen.Convert_HTMLtoBBCode(umbruch)))
+    End Sub
+
+    <Fact>
+    Public Sub Tooltip_behaelt_den_Text_nach_jedem_Zeilenumbruch()
+        Dim text = "a" & vbNewLine & "b" & vbNewLine & "c"
+        Assert.Equal(text, globalen.SplitToolTip(New Windows.Forms.ToolTip, text))
     End Sub
 
     <Fact>
@@ -63,6 +81,8 @@ Public Class HelferTests
         dt.Rows.Add(3, "Schmidt")
         dt.AcceptChanges()
         Assert.Equal(8, cDatatableUtils.getNextID(dt))
+        globalen.drAddFieldWithVal(dt.Rows(0), "Preis", 12.5)
+        Assert.Equal(12.5, dt.Rows(0)("Preis"))
 
         Assert.Single(cDatatableUtils.filterRows(dt, {"Name"}, {"O'Hara"}))
         Assert.Single(cDatatableUtils.filterRows(dt, {"Name"}, {"Sch"}, "like"))

@@ -25,6 +25,13 @@ Public Class KonfigurationTests
             Assert.Equal("meier", cClientConfiguration.getConfig.proxy_User)
             Assert.Equal(client.ClientID, cClientConfiguration.getConfig.ClientID)
 
+            ' Eine Datei ohne ClientID bekommt beim Laden eine, und die bleibt gespeichert.
+            cfg.GetConfigRow.SetClientIDNull()
+            cfg.save()
+            Dim neueID = cClientConfiguration.getConfig.ClientID
+            Assert.Equal(neueID, cClientConfiguration.getConfig.ClientID)
+            Assert.Equal("meier", cClientConfiguration.getConfig.proxy_User)
+
             Dim kunde = cCustomerConfiguration.getConfig
             Assert.True(File.Exists(kundenDatei))
             Assert.Equal("https://wellenia.example/Tarifrechner/Tarifrechner.asmx", kunde.wsURL)

@@ -64,6 +64,19 @@ Public Class ServerTests
         ds.WriteXml(datei)
         Call New cPreislisteManager().renewPreislisteAusWebservice()
         Assert.Equal("Lokal", New cPreislisteManager().ds.Partner(0).PartnerName)
+
+        ' Scheitert der Download einer neuen Version, bleibt die alte Preisliste.
+        ds.Properties(0).Version = 2
+        ds.WriteXml(datei)
+        Dim kundenDatei = AppDomain.CurrentDomain.BaseDirectory & "Files\customconfig.xml"
+        Dim original = File.ReadAllText(kundenDatei)
+        File.WriteAllText(kundenDatei, original.Replace("<wsRoot>http://localhost:8780", "<wsRoot>http://localhost:8780/fehlt"))
+        Try
+            Assert.ThrowsAny(Of Exception)(Sub() Call New cPreislisteManager().renewPreislisteAusWebservice())
+        Finally
+            File.WriteAllText(kundenDatei, original)
+        End Try
+        Assert.Equal("Lokal", New cPreislisteManager().ds.Partner(0).PartnerName)
         File.Copy(Path.Combine(Projektordner, "stubs", "wsTarifrechner", "Data", "Preisliste.xml"), datei, True)
     End Sub
 

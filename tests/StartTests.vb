@@ -57,12 +57,24 @@ Public Class StartTests
     <Fact>
     Public Sub neuer_Client_wird_registriert_und_wartet_auf_Freischaltung()
         neuerClient()
+        ' Ein eingerichteter Proxy (der Stand-in selbst); im Dialog ändert der Benutzer nur den Benutzernamen.
+        Dim proxy As New cClientConfiguration
+        With proxy.GetConfigRow
+            .proxy_Use_Proxy = True
+            .proxy_Address = "localhost"
+            .proxy_Port = 8780
+            .proxy_User = ""
+            .proxy_Pass = cCrypt.Encrypt("")
+            .proxy_Domain = ""
+        End With
+        proxy.save()
         Dim fehler As String = Nothing
         Dim meldungen = starten(Sub(f)
                                     Dim dlg = CType(f, frmRegisterClient)
                                     dlg.txtFirma.Text = "Muster GmbH"
                                     dlg.txtEMail.Text = "info@muster.example"
                                     dlg.txtFax.Text = "069 1234"
+                                    dlg.txtProxyUser.Text = "meier"
                                     dlg.btnRegister.PerformClick()
                                     fehler = dlg.lblInfo.Text
                                     dlg.txtName.Text = "Erika Muster"
@@ -71,6 +83,7 @@ Public Class StartTests
         Assert.Equal("Bitte geben Sie Ihren Namen ein.", fehler)
         Assert.Equal({modStringKonstante.msgZugang_noch_nicht_freigeschaltet}, meldungen)
         Assert.Equal(eAccess.AccessPending, New cAuthClient().validateLocalAuth())
+        Assert.Equal("meier", cClientConfiguration.getConfig.proxy_User)
     End Sub
 
     <Fact>
