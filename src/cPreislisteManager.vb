@@ -51,7 +51,7 @@ Public Class cPreislisteManager
             If File.Exists(globalen.mapFileToAppFolder("Data\Preisliste.xml")) Then
                 File.Delete(globalen.mapFileToAppFolder("Data\Preisliste.xml"))
             End If
-            File.Move(globalen.mapFileToAppFolder("Data\Preisliste.neu.xml"), globalen.mapFileToAppFolder("Data\Preisliste.xml"))
+            File.Move(globalen.mapFileToAppFolder("Data\Preisliste.neu.xml"), ConfigFile)
         End If
     End Sub
 
