@@ -48,8 +48,8 @@ Public Class cPreislisteManager
             ' The old file is replaced only after the download succeeded. This replaces only the
             ' file on disk. ds keeps the old data until a new instance reads the file.
             globalen.DownloadVomTarifserver("Data/Preisliste.xml", "Data\Preisliste.neu.xml")
-            If File.Exists(globalen.mapFileToAppFolder("Data\Preisliste.xml")) Then
-                File.Delete(globalen.mapFileToAppFolder("Data\Preisliste.xml"))
+            If File.Exists(ConfigFile) Then
+                File.Delete(ConfigFile)
             End If
             File.Move(globalen.mapFileToAppFolder("Data\Preisliste.neu.xml"), ConfigFile)
         End If

@@ -115,7 +115,7 @@ Public Class frmAuftragPrint
             MsgBox(String.Format(msgPDF_Datei_konnte_nicht_erstellt_werden_Fehlermeldung, ex.InnerException.Message), MsgBoxStyle.OkOnly)
             Exit Sub
         Catch ex As Exception
-            AddErrorLog(Me, System.Reflection.MethodBase.GetCurrentMethod, ex, "PDF konnte nicht erstellt werden.")
+            AddErrorLog(Me, System.Reflection.MethodBase.GetCurrentMethod, ex, logMsg_PDF_konnte_nicht_erstellt_werden)
             MsgBox(String.Format(msgPDF_Datei_konnte_nicht_erstellt_werden_Fehlermeldung, ex.Message), MsgBoxStyle.OkOnly)
             Exit Sub
         Finally
@@ -195,7 +195,7 @@ Public Class frmAuftragPrint
         row.Preis = String.Format(msgX_N2_Euro, partner.getPreis_Gesamt)
         ' The diesel surcharge applies only to partner ID 2. With preis_VolGew 250 and a factor of
         ' 0.1 it prints 25.00.
-        If partner.partner.ID = 2 Then
+        If partner.partner.ID = cPartner.PartnerDieselzuschlag Then
             row.Dieselzuschlag = String.Format(msgX_N2_Euro, partner.preis_VolGew * clientDieselZuschlag)
         Else
             row.Dieselzuschlag = " - "

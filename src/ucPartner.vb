@@ -59,7 +59,7 @@ Public Class ucPartner
     Sub refreshInfo()
         Try
             lblPartnerName.Text = Partner.partner.PartnerName
-            If Partner.partner.ID = 7 Then
+            If Partner.partner.ID = cPartner.PartnerLademeter Then
                 lblFormel.Text = "Lademeter:"
             Else
                 lblFormel.Text = "VG:"

@@ -27,7 +27,7 @@ Public Class ucPartner_Owneransicht
         txt_m3.Text = partner.lieferung.cbm.ToString("N2")
 
         'Berechnung Dieselzuschlag
-        If partner.partner.ID = 2 Then
+        If partner.partner.ID = cPartner.PartnerDieselzuschlag Then
             _Dieselzuschlag = globalen.clientDieselZuschlag
             numDieselzuschlag.Enabled = True
         Else
@@ -135,7 +135,7 @@ Public Class ucPartner_Owneransicht
         txtGesPreis.Text = partner.getPreis_Gesamt.ToString("N2")
 
         Dim diesel As Double
-        If partner.partner.ID = 2 And partner.lieferung.Sonderfahrt = False Then
+        If partner.partner.ID = cPartner.PartnerDieselzuschlag And partner.lieferung.Sonderfahrt = False Then
             diesel = partner.preis_VolGew * globalen.clientDieselZuschlag
             txtDieselzuschlag.Text = diesel.ToString("N2")
 
