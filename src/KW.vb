@@ -11,14 +11,14 @@ Public Class KW
   ''' as week 01 of next year, dates before Monday of this year's week 1 as last year's last week.
   ''' </summary>
   Public Function DateToWeek(dDate As Date) As String
-    Dim dJan1 As Date = CalendarWeek(1, dDate.Year)
-    Dim dJan12 As Date = CalendarWeek(1, dDate.Year + 1)
-    If dDate >= dJan12 Then
-      DateToWeek = CInt(dDate.Year + 1) & "01"
-    ElseIf dDate < dJan1 Then
-      DateToWeek = CInt(dDate.Year - 1) & Format(CInt(dDate.Subtract(CalendarWeek(1, dDate.Year - 1)).Days) \ 7 + 1, "00")
+    Dim dWoche1 As Date = CalendarWeek(1, dDate.Year)
+    Dim dWoche1Folgejahr As Date = CalendarWeek(1, dDate.Year + 1)
+    If dDate >= dWoche1Folgejahr Then
+      DateToWeek = (dDate.Year + 1) & "01"
+    ElseIf dDate < dWoche1 Then
+      DateToWeek = (dDate.Year - 1) & Format(dDate.Subtract(CalendarWeek(1, dDate.Year - 1)).Days \ 7 + 1, "00")
     Else
-      DateToWeek = CInt(dDate.Year) & Format(CInt(dDate.Subtract(dJan1).Days) \ 7 + 1, "00")
+      DateToWeek = dDate.Year & Format(dDate.Subtract(dWoche1).Days \ 7 + 1, "00")
     End If
   End Function
   Public Function CalendarWeek(nWeek As Integer, nYear As Integer) As Date

@@ -88,15 +88,15 @@ Public Class cDatatableUtils
     ''' </summary>
     Public Shared Function TableGroupBy(drs As DataRow(), ByVal [field] As String) As Dictionary(Of Integer, Integer)
 
-        Dim _dt As New Dictionary(Of Integer, Integer)
-        For Each _dx As DataRow In drs
-            If IsNumeric(_dx.Item([field])) Then
-                If Not _dt.ContainsKey(CInt(_dx.Item([field]))) Then
-                    _dt.Add(CInt(_dx.Item([field])), CInt(_dx.Item([field])))
+        Dim gruppen As New Dictionary(Of Integer, Integer)
+        For Each dr As DataRow In drs
+            If IsNumeric(dr.Item([field])) Then
+                If Not gruppen.ContainsKey(CInt(dr.Item([field]))) Then
+                    gruppen.Add(CInt(dr.Item([field])), CInt(dr.Item([field])))
                 End If
             End If
         Next
 
-        Return _dt
+        Return gruppen
     End Function
 End Class

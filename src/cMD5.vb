@@ -34,11 +34,6 @@ Public Class cMD5
     ''' characters read, which is the shorter length, not whether the files differ.
     ''' </summary>
     Public Shared Function compareFiles(file1 As String, file2 As String) As Integer
-        Dim byteFile1() As Byte = System.Text.Encoding.Default.GetBytes(file1)
-
-
-        Dim byteFile2() As Byte = System.Text.Encoding.Default.GetBytes(file2)
-
         Dim sr1 As StreamReader = New StreamReader(file1)
         Dim sr2 As StreamReader = New StreamReader(file2)
 

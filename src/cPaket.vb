@@ -25,8 +25,6 @@ Public Class cPaket
             Return Nothing
         Else
 
-            Dim neueTabelle As New dsPreisliste.PaketDataTable
-
             Dim neueZeile As dsPreisliste.PaketRow = CType(New dsPreisliste.PaketDataTable().NewRow, dsPreisliste.PaketRow)
             For Each col As DataColumn In dt.Columns
                 If neueZeile.Table.Columns.Contains(col.ColumnName) Then

@@ -77,7 +77,6 @@ Public Class frmAuftragPrint
             MsgBox(msgDruckvorgangWurdeAbgebrochen, vbExclamation)
             Exit Sub
         End If
-        Dim datasource As New ReportDataSource("DataSet1", reportDs)
 
         ' Clearing first keeps repeated runs from stacking data sources.
         Me.repView.LocalReport.DataSources.Clear()
@@ -305,7 +304,7 @@ Public Class frmAuftragPrint
         dtpEntladetermin_Uhrzeit_Ab.Enabled = chkEntladetermin_Uhrzeit_Ab.Checked
     End Sub
 
-    Private Sub txtBestimmungsland_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDestination.TextChanged
+    Private Sub txtDestination_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDestination.TextChanged
 
     End Sub
 

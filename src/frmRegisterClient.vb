@@ -190,12 +190,12 @@ Public Class frmRegisterClient
         isChangedProfil = True
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub txtProxy_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles txtProxyAddress.TextChanged, txtProxyDomain.TextChanged, txtProxyUser.TextChanged, txtProxyPass.TextChanged
         isChangedProxy = True
     End Sub
 
-    Private Sub NumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub txtProxyPort_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
             Handles txtProxyPort.ValueChanged
         isChangedProxy = True
     End Sub

@@ -316,7 +316,6 @@ Public Module globalen
       modulName = modul.GetType.ToString
     End If
     AddLog("[" + modulName + "." + method.Name + "]; Err:" + ex.Message + "; " + Msg, HTTPRequestObj)
-    Dim x As System.Reflection.MethodBase = System.Reflection.MethodBase.GetCurrentMethod
   End Sub
   ''' <summary>Fügt daten sicher einer Dataumn hinzu</summary>
   Public Sub drAddFieldWithVal(dr As DataRow, field As String, val As Object)

@@ -65,8 +65,7 @@ Public Class ucPartner
                 lblFormel.Text = "VG:"
             End If
             ' PartnerLogo
-            Dim myImage As Image = byteArrayToImage(Partner.partner.Logo)
-            picPartnerLogo.Image = myImage
+            picPartnerLogo.Image = byteArrayToImage(Partner.partner.Logo)
         Catch ex As Exception
             showError(ex)
         End Try
@@ -81,8 +80,7 @@ Public Class ucPartner
     Private Function byteArrayToImage(ByVal byteArrayIn() As Byte) As Image
         ' A Nothing logo throws here, and refreshInfo reports it through showError.
         Dim ms As New MemoryStream(byteArrayIn)
-        Dim returnImage As Image = Image.FromStream(ms)
-        Return returnImage
+        Return Image.FromStream(ms)
     End Function
 
     ''' <summary>
